@@ -17,10 +17,15 @@ Public Class frmMainTests
         Assert.All(password.ToCharArray(), Sub(c) Assert.Contains(CStr(c), chars))
     End Sub
 
+    'Raises an event of a control through its protected On method, as a user's action does.
+    Private Shared Sub Raise(ByVal control As Control, ByVal onMethod As String, ByVal e As EventArgs)
+        control.GetType().GetMethod(onMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, New Object() {e})
+    End Sub
+
     'Raises KeyPress on the length box and tells whether the key was refused.
     Private Shared Function Refused(ByVal box As TextBox, ByVal key As Char) As Boolean
         Dim e As New KeyPressEventArgs(key)
-        GetType(TextBox).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {e})
+        Raise(box, "OnKeyPress", e)
         Return e.Handled
     End Function
 
@@ -99,7 +104,7 @@ Public Class frmMainTests
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(opener))
         Dim saved = Environment.CurrentDirectory
         Using form = ShowForm()
-            Dim click = Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.lLinkCopyright, New Object() {New LinkLabelLinkClickedEventArgs(form.lLinkCopyright.Links(0))})
+            Dim click = Sub() Raise(form.lLinkCopyright, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(form.lLinkCopyright.Links(0)))
             Try
                 Environment.CurrentDirectory = dir
                 click()
