@@ -130,6 +130,7 @@ Public Class frmMain
             ranchar = CInt(BitConverter.ToUInt32(buf, 0) Mod CUInt(Len(allChar))) + 1
             myResult = myResult & Mid$(allChar, ranchar, 1)
         Next i
+        rng.Dispose()
         txtPwdValue.Text = myResult
     End Sub
 
