@@ -3,7 +3,7 @@ Imports System.Security.Cryptography
 Public Class frmMain
 
     '关闭窗体
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCloseMF.Click
+    Private Sub btnCloseMF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCloseMF.Click
         Me.Close()
     End Sub
     '获取密码
@@ -134,7 +134,7 @@ Public Class frmMain
         txtPwdValue.Text = myResult
     End Sub
 
-    Private Sub VScrollBar2_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles VSBar1.Scroll
+    Private Sub VSBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles VSBar1.Scroll
 
     End Sub
 
