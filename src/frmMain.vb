@@ -72,7 +72,7 @@ Public Class frmMain
             If e.KeyChar >= "0" And e.KeyChar <= "9" Then
                 Replace(txtPwdLen.Text, txtPwdLen.SelectedText, e.KeyChar.ToString)
             Else
-                If e.KeyChar <> Chr(&H8) Then
+                If e.KeyChar <> ControlChars.Back Then
                     e.Handled = True
                 End If
             End If
@@ -81,12 +81,12 @@ Public Class frmMain
             '没有选中内容
             If txtPwdLen.Text.Length < 3 Then
                 ' Below three characters only digits and backspace are let through.
-                If (e.KeyChar < "0" Or e.KeyChar > "9") And e.KeyChar <> Chr(8) Then
+                If (e.KeyChar < "0" Or e.KeyChar > "9") And e.KeyChar <> ControlChars.Back Then
                     e.Handled = True
                 End If
             Else
                 ' At three characters, matching MaxLength, only backspace is accepted.
-                If e.KeyChar <> Chr(&H8) Then
+                If e.KeyChar <> ControlChars.Back Then
                     e.Handled = True
                 End If
             End If

@@ -62,7 +62,7 @@ Public Class frmMainTests
             form.txtPwdLen.Select(1, 0)
             Assert.True(Refused(form.txtPwdLen, "a"c))
             Assert.False(Refused(form.txtPwdLen, "7"c))
-            Assert.False(Refused(form.txtPwdLen, Chr(8)))
+            Assert.False(Refused(form.txtPwdLen, ControlChars.Back))
             form.txtPwdLen.Text = "123"
             form.txtPwdLen.Select(3, 0)
             Assert.True(Refused(form.txtPwdLen, "4"c))
