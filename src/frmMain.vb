@@ -79,7 +79,7 @@ Public Class frmMain
 
         Else
             '没有选中内容
-            If txtPwdLen.Text.Length < 3 Then
+            If txtPwdLen.Text.Length < txtPwdLen.MaxLength Then
                 ' Below three characters only digits and backspace are let through.
                 If (e.KeyChar < "0" Or e.KeyChar > "9") And e.KeyChar <> ControlChars.Back Then
                     e.Handled = True
